@@ -1,0 +1,4 @@
+Partial Class AWD_Diagram
+    Inherits System.Windows.Forms.Form
+
+End Class
