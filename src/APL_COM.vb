@@ -142,6 +142,9 @@ Module APL_COM
     '   SIMULATOR VARIABLES
     '''''''''''''''''''''''''''''''''''''''''''''''''''''
     Public Simulator() As Byte
+    ' CAN message being edited in Dialog_CanMessageSetup: flags, ID (4 bytes, high first),
+    ' start bit, stop bit, and the data conversion type at index 9.
+    Public CanMessage(9) As Byte
     Public SimulatorSend As Boolean
     Public SimulatorReturn As Boolean
     Public SimulatorReturnSet As Byte

@@ -9,6 +9,49 @@ Partial Public Class FRM_main
 #Region " Sub CAN List "
 
 
+    ''' <summary>
+    ''' Fills APL_CAN.CanMessageList with one line per memory receive message, matched by TabIndex
+    ''' as in CanTransmitList.
+    ''' </summary>
+    Sub CanReceiveList()
+        For Cnt As Integer = 0 To APL_CAN.CanMessageList.Length - 1
+            Dim CanType As String = Nothing
+            Dim CanNumMessage As String = Nothing
+            Dim ExtendedId As String = "No"
+            Dim LengthType As String = Nothing
+            Dim TimeOut As String = Nothing
+            Dim ActiveTxt As String = "No"
+
+            For Each Cmb1 As ComboBox In PNL_Tbc1_Can1_MemReceiveMess_Can_Page1.Controls.OfType(Of ComboBox)()
+                If Cmb1.TabIndex = Cnt Then CanType = Cmb1.SelectedItem
+            Next
+            For Each Txt1 As TextBox In PNL_Tbc1_Can1_MemReceiveMess_ID_Page1.Controls.OfType(Of TextBox)()
+                If Txt1.TabIndex = Cnt Then CanNumMessage = Txt1.Text
+            Next
+            For Each Chk1 As CheckBox In PNL_Tbc1_Can1_MemReceiveMess_ID_Page1.Controls.OfType(Of CheckBox)()
+                If Chk1.TabIndex = Cnt AndAlso Chk1.Checked Then ExtendedId = "Yes"
+            Next
+            For Each Cmb2 As ComboBox In PNL_Tbc1_Can1_MemReceiveMess_Page1.Controls.OfType(Of ComboBox)()
+                If Cmb2.TabIndex = Cnt Then LengthType = Cmb2.SelectedItem
+            Next
+            For Each Nud1 As NumericUpDown In PNL_Tbc1_Can1_MemReceiveMess_Page1.Controls.OfType(Of NumericUpDown)()
+                If Nud1.TabIndex = Cnt Then TimeOut = Nud1.Value.ToString("F1")
+            Next
+            For Each Chk2 As CheckBox In PNL_Tbc1_Can1_MemReceiveMess_Page1.Controls.OfType(Of CheckBox)()
+                If Chk2.TabIndex = Cnt AndAlso Chk2.Checked Then ActiveTxt = "Yes"
+            Next
+
+            APL_CAN.CanMessageList(Cnt) = _
+            CStr(Cnt + 1) & ". " & _
+            CanType & _
+            ",  ID (hex): " & CanNumMessage & _
+            ",  Extended: " & ExtendedId & _
+            ",  Length: " & LengthType & _
+            ",  Timeout: " & TimeOut & " [s]" & _
+            ",  Active: " & ActiveTxt
+        Next
+    End Sub
+
     Sub CanTransmitList()
         Dim Cmax As Integer = APL_CAN.CanMessageList.Length - 1
         Dim CanType As String = Nothing
@@ -241,6 +284,9 @@ Partial Public Class FRM_main
 
     Private Sub CBX_Tbc1_Appl1_Show_EcuType_CheckedChanged(sender As Object, e As EventArgs) Handles CBX_Tbc1_Appl1_Show_EcuType.CheckedChanged
 
+        ' Mono's TabControl throws in Clear when it takes the focus while empty and reads its
+        ' selected page; with no page selected it reads none.
+        TBC_Main.SelectedIndex = -1
         If CBX_Tbc1_Appl1_Show_EcuType.Checked Then
             ' The tab list is rebuilt from scratch so the order stays fixed. The Boot tab is
             ' present only when the box is checked.

@@ -233,7 +233,7 @@ Partial Public Class FRM_main
     End Sub
 #End Region
 
-    Private Sub LSB_Main_Debug_RxD_DoubleClick()
+    Private Sub SerialPort1_DataReceived_Invoke(ByVal sender As Object, ByVal e As EventArgs)
         ' Adds only the byte at the current RxD_Index, not the whole receive buffer.
         LSB_Main_Debug_RxD.Items.Add(APL_COM.RxD_Data(APL_COM.RxD_Index))
     End Sub

@@ -130,6 +130,9 @@ Partial Public Class FRM_main
         Next
         RBN_Boot_Select_Main.Checked = True
 
+        ' Mono's TabControl throws in Clear when it takes the focus while empty and reads its
+        ' selected page; with no page selected it reads none.
+        TBC_Main.SelectedIndex = -1
         ' Tabs are cleared and re-added in a fixed order; the Boot tab is shown only with the ECU
         ' type option checked.
         If CBX_Tbc1_Appl1_Show_EcuType.Checked Then
