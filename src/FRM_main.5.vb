@@ -220,6 +220,8 @@ Partial Public Class FRM_main
     End Sub
 
     Private Sub TMR_SerialPort1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TMR_SerialPort1.Tick
+        ' Mono never raises SerialPort.DataReceived, so there the received bytes are taken here.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then SerialPort1_DataReceived(SerialPort1, Nothing)
         ACM.SerialPort(SerialPort1)
     End Sub
 
