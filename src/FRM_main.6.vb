@@ -164,7 +164,8 @@ Partial Public Class FRM_main
         ' base handler afterwards.
         Select Case (keyData)     '   Global function key for changes maps
             Case Keys.Alt Or Keys.X
-                Application.Exit()
+                ' Mono's Application.Exit skips FormClosed, where the settings are saved; Close raises it.
+                If Type.GetType("Mono.Runtime") IsNot Nothing Then Close() Else Application.Exit()
 
             Case Keys.F3
                 Open()
@@ -346,7 +347,8 @@ Partial Public Class FRM_main
 
     Private Sub TSB_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSB_Exit.Click
 
-        Application.Exit()
+        ' Mono's Application.Exit skips FormClosed, where the settings are saved; Close raises it.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Close() Else Application.Exit()
 
     End Sub
 
