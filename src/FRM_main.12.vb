@@ -488,6 +488,10 @@ Partial Public Class FRM_main
         ' equals the cell count only if it was zero on entry.
         For Each tb As TextBox In DEF_AWD.T_Main
             DEF_AWD.T_MainCnt += 1
+            ' Mono leaves the focus in a clicked cell (Select on the hidden edit box does not take it away as on Windows), so typed keys would also go into the cell's text.
+            tb.ReadOnly = True
+            ' Mono gives every TextBox an Undo/Cut/Copy/Paste menu that ShortcutsEnabled off does not drop; on a header right-click it opened and took the typed keys.
+            tb.ContextMenu = Nothing
         Next
         ' ReDim without Preserve discards earlier contents. An upper bound of T_MainCnt gives
         ' T_MainCnt + 1 elements.

@@ -491,6 +491,8 @@ Partial Public Class FRM_main
         End If
 
         ObjectProcess(Operation, AwdMap, CounterMap, "UInt08", "DecPlaces_0", NUD_Awd_Tbc1_Maps_StartProgram_Lock)
+        ObjectProcess(Operation, AwdMap, CounterMap, "24bitValue", "DecPlaces_0", MapPin)
+        ObjectProcess(Operation, AwdMap, CounterMap, "24bitValue", "DecPlaces_0", SerialNumSelect)
 
         'GrB_Awd_Tbc1_Map_Parameters State
         CounterMap = 482
