@@ -113,4 +113,21 @@ Public Class TransferTests
         Assert.Equal(5, coil.Value)
     End Sub
 
+    <Fact>
+    Public Sub MapFileSavedThenOpenedGivesTheMapBack()
+        ConnectedWithNewMap()
+        DEF_AWD.AwdMap(33) = 61
+        Main.AWD_CodeMapFile()
+        Dim saved = APL_SaveLoadFile.SaveLoad.ToArray()
+        DEF_AWD.AwdMap(33) = 0
+        Main.AWD_DecodeMapFile()
+        Assert.Equal(61, DEF_AWD.AwdMap(33))
+
+        saved(0) = "AWD Map Version 2"
+        APL_SaveLoadFile.SaveLoad = saved
+        DEF_AWD.AwdMap(33) = 0
+        Assert.Equal({"File not compatible !"}, Answering(DialogResult.OK, AddressOf Main.AWD_DecodeMapFile))
+        Assert.Equal(0, DEF_AWD.AwdMap(33))
+    End Sub
+
 End Class
