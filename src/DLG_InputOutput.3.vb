@@ -243,7 +243,7 @@ Partial Public Class DLG_InputOutput
                 LBL_A_Can_DataOutputLimit.Visible = True
                 ' Special Event Trigger Setting
                 PNL_A_Can_DataConversion_Special.Visible = True
-                Can_InOut = True '//// True input, False output ////
+                Can_InOut = False '//// False input (receive), True output (transmit) ////
                 Select Case INI.InputOutput_Action
                     Case "Add"
                         TXB_A_Name.Text = "New"
@@ -339,7 +339,7 @@ Partial Public Class DLG_InputOutput
                 LBL_A_Can_DataInputLimit.Visible = True
                 GBX_A_Can_DataOutput.Text = "Data Output To CAN Stream"
                 CBX_A_Can_DataOutput_LittleEdian.Visible = True
-                Can_InOut = False '//// True input, False output ////
+                Can_InOut = True '//// False input (receive), True output (transmit) ////
                 Select Case INI.InputOutput_Action
                     Case "Add"
                         TXB_A_Name.Text = "New"

@@ -377,7 +377,17 @@ Partial Public Class FRM_main
     End Sub
 
     Private Sub BTN_Output_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Output_Add.Click
+        INI.InputOutput_Select = "Output"
+        INI.InputOutput_Action = "Add"
+        INI.InputOutput_SelectedIndex = CByte(INI.EcuFlashSetting(INI.OffsetAdrOutput) + 1)
+        Array.Clear(INI.InputOutputSetup, 0, INI.InputOutputSetup.Length)
 
+        If DLG_InputOutput.ShowDialog = Windows.Forms.DialogResult.OK Then
+            INI.EcuFlashVersion_1(INI.InputOutput_Action, INI.OffsetAdrOutput)
+            Output_Overview()
+            LVW_Output.Items(INI.InputOutput_SelectedIndex - 1).Selected = True
+            LVW_Output.Focus()
+        End If
     End Sub
 
     ''' <summary>

@@ -204,6 +204,7 @@ Partial Module INI
         Containers(myWay, FRM_main.PNL_Tbc1_Can1_MemTransmitMess_ID_Page1)
         Containers(myWay, FRM_main.PNL_Tbc1_Can1_MemTransmitMess_Length_Page1)
         Containers(myWay, FRM_main.PNL_Tbc1_Can1_MemTransmitMess_Freq_Page1)
+        Containers(myWay, FRM_main.PNL_Tbc1_Can1_MemTransmitMess_RepTime_Page1)
         Containers(myWay, FRM_main.PNL_Tbc1_Can1_MemTransmitMess_DirecCopyFrom_Page1)
     End Sub
 #End Region
