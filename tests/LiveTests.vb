@@ -9,11 +9,6 @@ Public Class LiveTests
 
     Private Shared ReadOnly Main As FRM_main = Global.ECU_Control_Tool.My.MyProject.Forms.FRM_main
 
-    ''' <summary>Runs a form's private event handler, as a click or a timer tick does.</summary>
-    Private Shared Sub Handler(target As Object, name As String)
-        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {Nothing, EventArgs.Empty})
-    End Sub
-
     ''' <summary>Runs action and picks path in the file dialog it opens (Mono's dialog, by its fields).</summary>
     Private Shared Sub Choosing(dialog As FileDialog, path As String, action As Action)
         Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
@@ -63,7 +58,7 @@ Public Class LiveTests
             EcuLinkTests.Feed(port, Mon(1, 240, 55, 150, 10, 20, 30, 40, 50))
             EcuLinkTests.Feed(port, Mon(2, 60, 70, 100, 0, 12))
             EcuLinkTests.Feed(port, Mon(28, 0, &HD2, 4))
-            Handler(Main, "TMR_Logger_Tick")
+            SetupInOutTests.Raise(Main, "TMR_Logger_Tick")
         Next
         Assert.Equal(3, DEF_AWD.ActiveMap)
         Assert.Equal("TPS = 42 [%]", Main.LBL_Awd_Monitor01_Tps.Text)
@@ -87,25 +82,25 @@ Public Class LiveTests
         Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "livetests-" & Guid.NewGuid().ToString("N"))).FullName
         Main.TXB_Tbc1_Appl1_LoggerFilesDir_LoggerFilesDir.Text = dir
         APL_COM.MonitorEndSeqNum = 28
-        Handler(Main, "BTN_Main_Logger_Click")
-        Handler(Main, "TMR_Logger_Tick")
+        SetupInOutTests.Raise(Main, "BTN_Main_Logger_Click")
+        SetupInOutTests.Raise(Main, "TMR_Logger_Tick")
         For round As Byte = 1 To 11                ' the file is written at every eleventh packet
             EcuLinkTests.Feed(port, Mon(0, round, 2 * round, 7))
             EcuLinkTests.Feed(port, Mon(28, 0))
-            Handler(Main, "TMR_Logger_Tick")
+            SetupInOutTests.Raise(Main, "TMR_Logger_Tick")
         Next
-        Handler(Main, "BTN_Main_Logger_Click")
-        Handler(Main, "TMR_Logger_Tick")
+        SetupInOutTests.Raise(Main, "BTN_Main_Logger_Click")
+        SetupInOutTests.Raise(Main, "TMR_Logger_Tick")
         Dim log = Directory.GetFiles(dir).Single()
         Assert.StartsWith("AWD01A0042 - Date ", Path.GetFileName(log))
         Assert.Contains(" - Total Rec ", log)
 
-        Assert.Empty(TransferTests.Answering(DialogResult.OK, Sub() Choosing(Main.OpenFileLogger, log, Sub() Handler(Main, "TSM_StartLoggerFromFile_Click"))))
+        Assert.Empty(TransferTests.Answering(DialogResult.OK, Sub() Choosing(Main.OpenFileLogger, log, Sub() SetupInOutTests.Raise(Main, "TSM_StartLoggerFromFile_Click"))))
         Assert.True(APL_COM.LoggerPlay)
         Assert.Equal("Logger playing...", Main.TSL_LoggerMode.Text)
         Main.TRB_Main_Logger_PlayLogger.Value = 6
         Assert.Equal(New Byte() {7, 14, 7, 0}, APL_COM.Monitor.Take(4).ToArray())
-        Handler(Main, "TSM_EndLoggerFromFile_Click")
+        SetupInOutTests.Raise(Main, "TSM_EndLoggerFromFile_Click")
         Assert.False(APL_COM.LoggerPlay)
         Directory.Delete(dir, True)
     End Sub
@@ -117,7 +112,7 @@ Public Class LiveTests
         Main.AWD_CodeMapFile()                      ' a map file
         IO.File.WriteAllLines(file, APL_SaveLoadFile.SaveLoad)
         Assert.Equal({"File not compatible !"}, TransferTests.Answering(DialogResult.OK,
-            Sub() Choosing(Main.OpenFileLogger, file, Sub() Handler(Main, "TSM_StartLoggerFromFile_Click"))))
+            Sub() Choosing(Main.OpenFileLogger, file, Sub() SetupInOutTests.Raise(Main, "TSM_StartLoggerFromFile_Click"))))
         Assert.False(APL_COM.LoggerPlay)
         IO.File.Delete(file)
     End Sub
@@ -129,7 +124,7 @@ Public Class LiveTests
         APL_COM.Monitor(5) = 3
         DEF_AWD.Dialog_Simulator_LocationX = 120
         DEF_AWD.Dialog_Simulator_LocationY = 80
-        Handler(Main, "TSB_Simulator_Click")
+        SetupInOutTests.Raise(Main, "TSB_Simulator_Click")
         Dim sim = Global.ECU_Control_Tool.My.MyProject.Forms.AWD_Simulator
         Assert.Equal(New Point(120, 80), sim.Location)
         sim.NUD_Testing_Map.Value = 3

@@ -16,7 +16,7 @@ Public Class SetupInOutTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Sub Raise(ByVal myForm As Object, ByVal myHandler As String, Optional ByVal myArgs As EventArgs = Nothing)
+    Friend Shared Sub Raise(ByVal myForm As Object, ByVal myHandler As String, Optional ByVal myArgs As EventArgs = Nothing)
         myForm.GetType().GetMethod(myHandler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(myForm, {myForm, If(myArgs, EventArgs.Empty)})
     End Sub
 
