@@ -937,6 +937,8 @@ Module APL_COM
                                 End If
                             Next
                         Case 3
+                            SP1_TransmitA_CntInstr = 2
+                            SP1_TransmitA_NumInstr = 252
                             SP1_TransmitA_ParamArr(0) = 255     ' End
                             UploaderActive = False
                             If WriteToFlashProcess Then
@@ -1016,6 +1018,8 @@ Module APL_COM
                                 CntIncrement = CntIncrement + 1
                             Next
                         Case 3
+                            SP1_TransmitA_CntInstr = 2
+                            SP1_TransmitA_NumInstr = 252
                             SP1_TransmitA_ParamArr(0) = 255     ' End
                             UploaderActive = False
                     End Select
@@ -1027,7 +1031,7 @@ Module APL_COM
                 MessageBox.Show("Write Eeprom Error !")
         End Select
         If SP1_TransmitA_ParamArr(0) = 11 Then
-            FlashProgress = (((ArrayOffset * 4) + UploaderAdr) * 100) / (UploaderArrOut.Length / 17)
+            FlashProgress = (((ArrayOffset * 4) + UploaderAdr) * 100) / (UploaderArrOut.Length / 18)
             FlashProgress = Math.Round(FlashProgress)
 
             If (FlashProgress > 100) Then
@@ -1044,7 +1048,7 @@ Module APL_COM
         End If
 
         If SP1_TransmitA_ParamArr(0) = 21 Then
-            FlashProgress = (((ArrayOffset * 1) + UploaderAdr) * 100) / (UploaderArrOut.Length / 17)
+            FlashProgress = (((ArrayOffset * 1) + UploaderAdr) * 100) / (UploaderArrOut.Length / 18)
             FlashProgress = Math.Round(FlashProgress)
 
             If (FlashProgress > 100) Then
@@ -1609,7 +1613,7 @@ Module APL_COM
         Dim CntArr As Integer
         Dim UploaderArrFCount As Integer
 
-        UploaderArrFCount = (((myArray.Length - 1) / 16) + 1)
+        UploaderArrFCount = ((myArray.Length - 1 + 15) \ 16) + 1
         ReDim UploaderArrOut(UploaderArrFCount, 17)
         UploaderArrOut(0, 0) = 0
         UploaderArrOut(0, 1) = myAddr.Substring(4, 2)
@@ -1618,9 +1622,9 @@ Module APL_COM
         CntArr = 1
         For i As Integer = 1 To UploaderArrFCount - 1
             UploaderArrOut(i, 0) = 2
-            UploaderArrOut(i, 1) = 16
+            UploaderArrOut(i, 1) = Math.Min(16, myArray.Length - CntArr)
             For j As Integer = 2 To 17
-                UploaderArrOut(i, j) = myArray(CntArr)
+                If CntArr < myArray.Length Then UploaderArrOut(i, j) = myArray(CntArr)
                 CntArr = CntArr + 1
             Next
         Next
