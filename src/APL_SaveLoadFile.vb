@@ -113,7 +113,7 @@ Module APL_SaveLoadFile
         SaveLoad = File.ReadAllLines(tmpText)
         '-- Load disk values into windows forms etc.
         LoadIniAray()
-        LoadIniFileOk = False
+        LoadIniFileOk = True
       End If
     Catch ex As Exception
       If SaveLoadFileDebug Then
