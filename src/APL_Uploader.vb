@@ -40,6 +40,8 @@ Public Class APL_Uploader
                 UploaderPath = IO.Path.GetDirectoryName(OpenFileDialog1.FileName)
             Catch
                 MsgBox("Open file error.")
+                Me.DialogResult = Windows.Forms.DialogResult.Cancel
+                Me.Close()
             End Try
         Else
             Me.DialogResult = Windows.Forms.DialogResult.Cancel
@@ -129,7 +131,7 @@ Public Class APL_Uploader
                     If ((leng Mod 2) = 0) Then
                         bytelength -= 1
                     Else
-                        hex_string = "0" + hex_string
+                        temp_string = "0" + temp_string
                     End If
                     For j = 0 To bytelength                                 ' define bytearray - HEX-bytes
                         hex_byte(j) = Convert.ToByte(temp_string.Substring(j * 2, 2), 16)
