@@ -477,7 +477,7 @@ Public Class AWD_Simulator
 
     ''' <summary>
     ''' Each box that goes from checked to unchecked raises its CheckedChanged handler, which clears
-    ''' its bit and sends. Boxes already unchecked send nothing, so this can produce zero to nine
+    ''' its bit and sends. Boxes already unchecked send nothing, so this can produce zero to ten
     ''' frames.
     ''' </summary>
     Private Sub BTN_Testing_AllOverrideCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTN_Testing_AllOverrideCancel.Click
@@ -486,6 +486,7 @@ Public Class AWD_Simulator
         CBX_Testing_OverSpeed.Checked = False
         CBX_Testing_OverBrk.Checked = False
         CBX_Testing_OverTemp.Checked = False
+        CBX_Testing_OverLock.Checked = False
 
         CBX_Testing_OverBits.Checked = False
         CBX_Testing_OverGBrk.Checked = False
