@@ -1,6 +1,8 @@
 Partial Public Class DLG_InputOutput
     Inherits System.Windows.Forms.Form
 
+    Private dialogControlsBuilt As Boolean
+
     ''' <summary>
     ''' Brings every control back to its default before the saved settings are read, so nothing from
     ''' an earlier session or an earlier Copy layout carries over. loadProcess stays True from here
@@ -58,38 +60,40 @@ Partial Public Class DLG_InputOutput
         simulatorEnable = False
 
         '// Add handlers for simulator
-        For Each item As NumericUpDown In GBX_A_Can_MessEditing.Controls.OfType(Of NumericUpDown)()
-            AddHandler item.ValueChanged, AddressOf SimulatorAction
-        Next
-        For Each item As ComboBox In GBX_A_Can_MessEditing.Controls.OfType(Of ComboBox)()
-            AddHandler item.SelectedIndexChanged, AddressOf SimulatorAction
-        Next
-        For Each item As CheckBox In GBX_A_Can_MessEditing.Controls.OfType(Of CheckBox)()
-            AddHandler item.CheckedChanged, AddressOf SimulatorAction
-        Next
-        For Each gbx As GroupBox In PNL_A.Controls.OfType(Of GroupBox)()
-            For Each item As CheckBox In gbx.Controls.OfType(Of CheckBox)()
-                AddHandler item.CheckedChanged, AddressOf SimulatorAction
-            Next
-            For Each item As NumericUpDown In gbx.Controls.OfType(Of NumericUpDown)()
+        If Not dialogControlsBuilt Then
+            For Each item As NumericUpDown In GBX_A_Can_MessEditing.Controls.OfType(Of NumericUpDown)()
                 AddHandler item.ValueChanged, AddressOf SimulatorAction
             Next
-            For Each item As ComboBox In gbx.Controls.OfType(Of ComboBox)()
+            For Each item As ComboBox In GBX_A_Can_MessEditing.Controls.OfType(Of ComboBox)()
                 AddHandler item.SelectedIndexChanged, AddressOf SimulatorAction
             Next
-        Next
-        For Each datacorver As Panel In GBX_A_DataConversion.Controls.OfType(Of Panel)()
-            For Each item As CheckBox In datacorver.Controls.OfType(Of CheckBox)()
+            For Each item As CheckBox In GBX_A_Can_MessEditing.Controls.OfType(Of CheckBox)()
                 AddHandler item.CheckedChanged, AddressOf SimulatorAction
             Next
-            For Each item As NumericUpDown In datacorver.Controls.OfType(Of NumericUpDown)()
-                AddHandler item.ValueChanged, AddressOf SimulatorAction
+            For Each gbx As GroupBox In PNL_A.Controls.OfType(Of GroupBox)()
+                For Each item As CheckBox In gbx.Controls.OfType(Of CheckBox)()
+                    AddHandler item.CheckedChanged, AddressOf SimulatorAction
+                Next
+                For Each item As NumericUpDown In gbx.Controls.OfType(Of NumericUpDown)()
+                    AddHandler item.ValueChanged, AddressOf SimulatorAction
+                Next
+                For Each item As ComboBox In gbx.Controls.OfType(Of ComboBox)()
+                    AddHandler item.SelectedIndexChanged, AddressOf SimulatorAction
+                Next
             Next
-        Next
-        ' The static-byte checkboxes go to SimulatorTransmitReset instead of SimulatorAction.
-        For Each item As CheckBox In PNL_A_Can_DataConversion_StaticBytes.Controls.OfType(Of CheckBox)()
-            AddHandler item.CheckedChanged, AddressOf SimulatorTransmitReset
-        Next
+            For Each datacorver As Panel In GBX_A_DataConversion.Controls.OfType(Of Panel)()
+                For Each item As CheckBox In datacorver.Controls.OfType(Of CheckBox)()
+                    AddHandler item.CheckedChanged, AddressOf SimulatorAction
+                Next
+                For Each item As NumericUpDown In datacorver.Controls.OfType(Of NumericUpDown)()
+                    AddHandler item.ValueChanged, AddressOf SimulatorAction
+                Next
+            Next
+            ' The static-byte checkboxes go to SimulatorTransmitReset instead of SimulatorAction.
+            For Each item As CheckBox In PNL_A_Can_DataConversion_StaticBytes.Controls.OfType(Of CheckBox)()
+                AddHandler item.CheckedChanged, AddressOf SimulatorTransmitReset
+            Next
+        End If
         ' Records whether the ID trap and simulator windows were open when this dialog loaded.
         If Dialog_IDTrap.Visible Then
             idTrapVisibleFlag = True
@@ -124,63 +128,66 @@ Partial Public Class DLG_InputOutput
         'Paint CAN data bits
         location_x_cnt = LOCATION_X_START
         '// Monitor
-        For i = 0 To 7
-            For ii = 0 To 7
-                With DEF_AWD.textbox
-                    ' The integer is stored as its text form, "1" to "64".
-                    .Name = textbox_cnt
-                    .Size = New Size(TEXT_WIDTH, TEXT_HEIGHT)
-                    .Location = New Point(location_x_cnt, location_y)
-                    .Cursor = Cursors.Arrow
-                    .TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-                    .ShortcutsEnabled = False
-                    .BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-                    .TabStop = False
-                    .BackColor = Color.White
-                    .Text = "x"
-                    .Enabled = False
-                End With
-                PNL_A_CanSetup_MessageMonitor.Controls.Add(DEF_AWD.textbox) 'Add the textbox to the controls collection
-                c_MessageBitsMonitor.Add(DEF_AWD.textbox, Nothing)
-                ' Each cell moves by TEXT_WIDTH - 1 = 19 px, so neighbouring borders overlap by
-                ' one pixel. location_y never changes, so all 64 cells sit in one row, from x = 3
-                ' to 3 + 63 * 19 = 1200.
-                location_x_cnt = location_x_cnt + (TEXT_WIDTH - 1) 'Next bit location
-                textbox_cnt = textbox_cnt + 1
-                ' A new TextBox must be made after each Add. Otherwise the next pass would move
-                ' and rename the control that was just placed.
-                DEF_AWD.textbox = New TextBox
-                k = k + 1
+        If Not dialogControlsBuilt Then
+            For i = 0 To 7
+                For ii = 0 To 7
+                    With DEF_AWD.textbox
+                        ' The integer is stored as its text form, "1" to "64".
+                        .Name = textbox_cnt
+                        .Size = New Size(TEXT_WIDTH, TEXT_HEIGHT)
+                        .Location = New Point(location_x_cnt, location_y)
+                        .Cursor = Cursors.Arrow
+                        .TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+                        .ShortcutsEnabled = False
+                        .BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+                        .TabStop = False
+                        .BackColor = Color.White
+                        .Text = "x"
+                        .Enabled = False
+                    End With
+                    PNL_A_CanSetup_MessageMonitor.Controls.Add(DEF_AWD.textbox) 'Add the textbox to the controls collection
+                    c_MessageBitsMonitor.Add(DEF_AWD.textbox, Nothing)
+                    ' Each cell moves by TEXT_WIDTH - 1 = 19 px, so neighbouring borders overlap by
+                    ' one pixel. location_y never changes, so all 64 cells sit in one row, from x = 3
+                    ' to 3 + 63 * 19 = 1200.
+                    location_x_cnt = location_x_cnt + (TEXT_WIDTH - 1) 'Next bit location
+                    textbox_cnt = textbox_cnt + 1
+                    ' A new TextBox must be made after each Add. Otherwise the next pass would move
+                    ' and rename the control that was just placed.
+                    DEF_AWD.textbox = New TextBox
+                    k = k + 1
+                Next
             Next
-        Next
-        'Paint CAN message setting
-        textbox_cnt = 1
-        location_x_cnt = LOCATION_X_START
-        For i = 0 To 7
-            For ii = 0 To 7
-                With DEF_AWD.textbox
-                    .Name = textbox_cnt
-                    .Size = New Size(TEXT_WIDTH, TEXT_HEIGHT)
-                    .Location = New Point(location_x_cnt, location_y)
-                    .Cursor = Cursors.Arrow
-                    .TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-                    .ShortcutsEnabled = False
-                    .BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-                    .TabStop = False
-                    .BackColor = Color.White
-                    ' Each byte is labelled 7 down to 0, so the highest bit of every byte is on
-                    ' the left.
-                    .Text = 7 - ii 'Paint the bit number
-                    .Enabled = False
-                End With
-                PNL_A_Can__bits.Controls.Add(DEF_AWD.textbox) 'Add the textbox to the controls collection
-                c_MessageBitsSetting.Add(DEF_AWD.textbox, Nothing)
-                location_x_cnt = location_x_cnt + (TEXT_WIDTH - 1) 'Next bit location
-                textbox_cnt = textbox_cnt + 1
-                DEF_AWD.textbox = New TextBox
-                k = k + 1
+            'Paint CAN message setting
+            textbox_cnt = 1
+            location_x_cnt = LOCATION_X_START
+            For i = 0 To 7
+                For ii = 0 To 7
+                    With DEF_AWD.textbox
+                        .Name = textbox_cnt
+                        .Size = New Size(TEXT_WIDTH, TEXT_HEIGHT)
+                        .Location = New Point(location_x_cnt, location_y)
+                        .Cursor = Cursors.Arrow
+                        .TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+                        .ShortcutsEnabled = False
+                        .BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+                        .TabStop = False
+                        .BackColor = Color.White
+                        ' Each byte is labelled 7 down to 0, so the highest bit of every byte is on
+                        ' the left.
+                        .Text = 7 - ii 'Paint the bit number
+                        .Enabled = False
+                    End With
+                    PNL_A_Can__bits.Controls.Add(DEF_AWD.textbox) 'Add the textbox to the controls collection
+                    c_MessageBitsSetting.Add(DEF_AWD.textbox, Nothing)
+                    location_x_cnt = location_x_cnt + (TEXT_WIDTH - 1) 'Next bit location
+                    textbox_cnt = textbox_cnt + 1
+                    DEF_AWD.textbox = New TextBox
+                    k = k + 1
+                Next
             Next
-        Next
+            dialogControlsBuilt = True
+        End If
 
         '//// Paint input / output setup for Input(Input data from pin) ////
         Select Case INI.InputOutput_Select
@@ -478,10 +485,10 @@ Partial Public Class DLG_InputOutput
     End Sub
 
     Private Sub CMB_A_CopyTo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMB_A_CopyTo.SelectedIndexChanged
-        ' The combo position is 0-based, so a position below InputBasicNum is a basic entry. For
-        ' example, with InputBasicNum = 3, positions 0 to 2 are basic.
-        If CMB_A_CopyTo.SelectedIndex < INI.InputBasicNum Then
-            TXB_A_Name.Text = INI.InputBasicNameText(INI.InputOutput_SelectedIndex - 1)
+        ' The combo position is 0-based, so a position below the basic count (InputBasicNum or
+        ' OutputBasicNum) is a basic entry. For example, with a count of 3, positions 0 to 2 are basic.
+        If CMB_A_CopyTo.SelectedIndex >= 0 AndAlso CMB_A_CopyTo.SelectedIndex < If(Can_InOut, INI.OutputBasicNum, INI.InputBasicNum) Then
+            TXB_A_Name.Text = If(Can_InOut, INI.OutputBasicNameText(CMB_A_CopyTo.SelectedIndex), INI.InputBasicNameText(CMB_A_CopyTo.SelectedIndex))
             TXB_A_Name.Enabled = False
         Else
             TXB_A_Name.Enabled = True
