@@ -1,6 +1,8 @@
 Partial Public Class DLG_InputOutput
     Inherits System.Windows.Forms.Form
 
+    Private readWriteFailed As Boolean
+
     Private Sub CBX_A_Test_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBX_A_Test.CheckedChanged
         ' The test panel follows the check box. Only the second source type reacts, and it is
         ' passed the check state.
@@ -21,6 +23,7 @@ Partial Public Class DLG_InputOutput
     Private Sub BTN_Ok_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTN_Ok.Click
         ' Only OK writes back to the setup buffer. Cancel closes without touching it.
         ReadWriteData("Write")
+        If readWriteFailed Then Exit Sub
         DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
@@ -45,6 +48,7 @@ Partial Public Class DLG_InputOutput
         Dim PinNumDig As Byte = INI.InputPinDig(CMB_A_Pin_Pin.SelectedIndex)
         Dim PinNumAdc As Byte = INI.InputPinAdc(CMB_A_Pin_Pin.SelectedIndex)
         Dim fromSelectedIndexReset As String = Nothing
+        readWriteFailed = False
 
         Try
             FUN.ObjectProcess(myWay, INI.InputOutputSetup, i, "Byte", "-", TypeFromBegin)
@@ -122,8 +126,12 @@ Partial Public Class DLG_InputOutput
                     ' The start and stop bits are stored as 64 minus the track bar value, so the
                     ' byte counts from the other end of the 64-bit message. A start bit of 60
                     ' stores 4, and a stop bit of 0 stores 64.
-                    FUN.ObjectProcess(myWay, INI.InputOutputSetup, i, "Byte", "-", 64 - TRB_A_Can_MessageDataBitSetting_StartBit.Value)
-                    FUN.ObjectProcess(myWay, INI.InputOutputSetup, i, "Byte", "-", 64 - TRB_A_Can_MessageDataBitSetting_StopBit.Value)
+                    Dim startBitStored As Byte = CByte(64 - TRB_A_Can_MessageDataBitSetting_StartBit.Value)
+                    FUN.ObjectProcess(myWay, INI.InputOutputSetup, i, "Byte", "-", startBitStored)
+                    If myWay = "Read" Then TRB_A_Can_MessageDataBitSetting_StartBit.Value = 64 - startBitStored
+                    Dim stopBitStored As Byte = CByte(64 - TRB_A_Can_MessageDataBitSetting_StopBit.Value)
+                    FUN.ObjectProcess(myWay, INI.InputOutputSetup, i, "Byte", "-", stopBitStored)
+                    If myWay = "Read" Then TRB_A_Can_MessageDataBitSetting_StopBit.Value = 64 - stopBitStored
 
                     FUN.ObjectProcess(myWay, INI.InputOutputSetup, i, "Index", "-", CMB_A_DataConversion_DataType)
 
@@ -197,6 +205,7 @@ Partial Public Class DLG_InputOutput
         Catch ex As Exception
             ' Any failure stops the walk partway. Bytes already processed stay changed, and the
             ' length byte is not updated.
+            readWriteFailed = True
             MessageBox.Show("chyba na ReadWriteData")
         End Try
 
