@@ -413,6 +413,8 @@ Partial Public Class DLG_InputOutput
 
     Private Sub DLG_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         TMR_Main.Enabled = False
+        ' The simulator timer sends for this dialog only; Load starts it again.
+        TMR_Simulator.Enabled = False
         Dialog_InputOutput_ActiveLocation = False
     End Sub
 

@@ -309,7 +309,7 @@ Partial Public Class DLG_InputOutput
     ' ***************************************
 
     Private Sub TMR_Simulator_Tick(sender As Object, e As EventArgs) Handles TMR_Simulator.Tick
-        If (simulatorSend Or simulatorRepeatSend) AndAlso (simulatorEnable And Not simulatorSend) Then
+        If (simulatorSend Or simulatorRepeatSend) AndAlso simulatorEnable Then
             If simulatorSend Then
                 simulationRepeat = 0
                 If Me.simulatorRepeatSend Then
