@@ -179,11 +179,6 @@ Public Class Dialog_CanMessageSetup
         Index = 0
         ' Writes go in the same order Load reads them: state bits, then four ID bytes high first,
         ' then start bit and stop bit. The data type is stored at its own index 9.
-        FUN.ObjectProcess(Cmd, APL_COM.CanMessage, Index, "State", "bit_0", Me.CBX_CanMessSet_Identifier_Extended)
-        FUN.ObjectProcess(Cmd, APL_COM.CanMessage, Index, "State", "bit_1", Me.CBX_CanMessSet_MessageData_HighToLow)
-        FUN.ObjectProcess(Cmd, APL_COM.CanMessage, Index, "State", "bit_2", Me.CBX_CanMessSet_MessageData_Multiplaxer)
-        FUN.ObjectProcess(Cmd, APL_COM.CanMessage, Index, "State", "bit_3", Me.CBX_CanMessSet_MultiplexerData_HighToLow)
-        Index = Index + 1
         ' Left-pads the ID with zeros to eight hex digits. Example: "705" becomes "00000705", so
         ' ID4 is "00", ID3 "00", ID2 "07", ID1 "05".
         For Temp_i = 0 To 7
@@ -195,15 +190,25 @@ Public Class Dialog_CanMessageSetup
         ID2 = IDstring.Substring(4, 2)
         ID3 = IDstring.Substring(2, 2)
         ID4 = IDstring.Substring(0, 2)
+        Try
+            Convert.ToInt32(ID1, 16)
+            Convert.ToInt32(ID2, 16)
+            Convert.ToInt32(ID3, 16)
+            Convert.ToInt32(ID4, 16)
+        Catch ex As Exception
+            MsgBox("ID must be hexadecimal")
+            Exit Sub
+        End Try
         ' Extended IDs allow up to 1F in the top byte, so at most 1FFFFFFF. Standard IDs need the
-        ' top two bytes zero and the third at most 7, so at most 7FF. A rejected ID exits after
-        ' the state bits are already written, and the dialog stays open.
+        ' top two bytes zero and the third at most 7, so at most 7FF. A rejected ID exits before
+        ' anything is written, and the dialog stays open.
         If CBX_CanMessSet_Identifier_Extended.Checked Then
             Temp_i = Convert.ToInt32(ID4, 16)
             If Temp_i > 31 Then
                 MsgBox("ID must be max 1FFFFFFF")
                 Exit Sub
             End If
+            WriteStateBits(Cmd, Index)
             FUN.ObjectProcess(Cmd, APL_COM.CanMessage, Index, "Byte", "-", Temp_i)
             Temp_i = Convert.ToInt32(ID3, 16)
             FUN.ObjectProcess(Cmd, APL_COM.CanMessage, Index, "Byte", "-", Temp_i)
@@ -227,6 +232,7 @@ Public Class Dialog_CanMessageSetup
                 MsgBox("ID must be max 7FF")
                 Exit Sub
             End If
+            WriteStateBits(Cmd, Index)
             FUN.ObjectProcess(Cmd, APL_COM.CanMessage, Index, "Byte", "-", 0)
             FUN.ObjectProcess(Cmd, APL_COM.CanMessage, Index, "Byte", "-", 0)
             FUN.ObjectProcess(Cmd, APL_COM.CanMessage, Index, "Byte", "-", Temp_i)
@@ -245,6 +251,14 @@ Public Class Dialog_CanMessageSetup
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
+    End Sub
+
+    Private Sub WriteStateBits(ByVal Cmd As String, ByRef Index As Integer)
+        FUN.ObjectProcess(Cmd, APL_COM.CanMessage, Index, "State", "bit_0", Me.CBX_CanMessSet_Identifier_Extended)
+        FUN.ObjectProcess(Cmd, APL_COM.CanMessage, Index, "State", "bit_1", Me.CBX_CanMessSet_MessageData_HighToLow)
+        FUN.ObjectProcess(Cmd, APL_COM.CanMessage, Index, "State", "bit_2", Me.CBX_CanMessSet_MessageData_Multiplaxer)
+        FUN.ObjectProcess(Cmd, APL_COM.CanMessage, Index, "State", "bit_3", Me.CBX_CanMessSet_MultiplexerData_HighToLow)
+        Index = Index + 1
     End Sub
 
     Public Sub BitsSetColour()
