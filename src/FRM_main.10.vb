@@ -256,7 +256,7 @@ Partial Public Class FRM_main
             myListView.Items(Index1).SubItems.Add(TempTextInOutEventTriggerSingle)
 
             'Change color for all input and output basic
-            If Index1 < INI.InputBasicNum Then myListView.Items(Index1).BackColor = Color.LightYellow
+            If (myInOut = "Input" AndAlso Index1 < INI.InputBasicNum) OrElse (myInOut = "Output" AndAlso Index1 < INI.OutputBasicNum) Then myListView.Items(Index1).BackColor = Color.LightYellow
         Next
 
         'Remove the last element 
