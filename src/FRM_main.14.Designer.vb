@@ -13,7 +13,7 @@ Partial Class FRM_main
         Me.LBL_Boot_Info_15.Name = "LBL_Boot_Info_15"
         Me.LBL_Boot_Info_15.Size = New System.Drawing.Size(47, 13)
         Me.LBL_Boot_Info_15.TabIndex = 47
-        Me.LBL_Boot_Info_15.Text = "Info 31"
+        Me.LBL_Boot_Info_15.Text = "Info 15"
         Me.LBL_Boot_Info_15.Visible = False
         '
         'LBL_Boot_Info_14
