@@ -254,9 +254,9 @@ Partial Public Class FRM_main
             ValueInt1 = T_Main(Index).text
 
             If Counter2 < CountRow_BRK Then
-                ValueInt2 = Integer.Parse(T_Main(Index + CountCol_main + 1).text)
+                ValueInt2 = Integer.Parse(T_Main(Index + CountCol_BRK + 1).text)
                 If ValueInt3 > ValueInt2 Then
-                    T_Main_CheckHeader(Index + CountCol_main + 1) = True
+                    T_Main_CheckHeader(Index + CountCol_BRK + 1) = True
                 Else
                     ValueInt3 = ValueInt2
                 End If
