@@ -48,6 +48,7 @@ Partial Public Class FRM_main
         LBL_Awd_Tbc1_Maps_Main_Speed.Visible = True                             ' Label Title Tables
 
         LBL_Awd_Tbc1_Maps_Lfb.Visible = True
+        LBL_Awd_Tbc1_Maps_Lfb_Speed.Visible = True
         CBX_Awd_Tbc1_Maps_Lfb_TableAsComp.Visible = True                       ' CheckBox LFB Table As Compens
         CBX_Awd_Tbc1_Maps_Lfb_Active.Visible = True
         LBL_Awd_Tbc1_Maps_Lfb_Tps.Visible = True
@@ -57,6 +58,7 @@ Partial Public Class FRM_main
         LBL_Awd_Tbc1_Maps_Brake.Visible = True
         CBX_Awd_Tbc1_Maps_Brake_SteeringAngleComp.Visible = True
         CBX_Awd_Tbc1_Maps_Brake_SlipRearComp.Visible = True
+        LBL_Awd_Tbc1_Maps_Brake_Speed.Visible = True
         CBX_Awd_Tbc1_Maps_Brake_Active.Visible = True
         LBL_Awd_Tbc1_Maps_BrakeSens.Visible = True
         NUD_Awd_Tbc1_Maps_BrakeSens.Visible = True
