@@ -36,7 +36,7 @@ Partial Public Class FRM_main
 
         If CheckHeadesflag Then
             MessageBox.Show("Invalid header")
-            CBX_Awd_Tbc1_Maps_MemoryAwd_LockUnlock.Checked = False
+            CBX_Awd_Tbc1_Maps_MemoryAwd_LockUnlock.Checked = Not CBX_Awd_Tbc1_Maps_MemoryAwd_LockUnlock.Checked
             Exit Sub
         End If
 
@@ -78,7 +78,7 @@ Partial Public Class FRM_main
                         ' Only the low three bytes of the serial are stored. A blank or
                         ' non-numeric serial is stored as 0.
                         If Integer.TryParse(strIN, Num) Then
-                            Val = CUInt(Num)
+                            Val = CUInt(Num And &HFFFFFF)
                             buf = BitConverter.GetBytes(Val)
                             AwdMap(k + 3) = buf(0)
                             AwdMap(k + 4) = buf(1)
