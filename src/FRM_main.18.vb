@@ -209,7 +209,7 @@ Partial Public Class FRM_main
                         If DEF_AWD.EndPointX > ((DEF_AWD.TB_ComSizeX - 1) * c) And DEF_AWD.EndPointX <= (DEF_AWD.TB_ComSizeX - 1) * (c + 1) And DEF_AWD.EndPointY > ((DEF_AWD.TB_SizeY - 1) * b) And DEF_AWD.EndPointY <= (DEF_AWD.TB_SizeY - 1) * (b + 1) Then
                             DEF_AWD.EndCell = (DEF_AWD.OffsetCell + c) + ((b * (DEF_AWD.CountCol + 1)) - b) + 1
                         Else
-                            DEF_AWD.ArrMapEditSelect((DEF_AWD.OffsetCell + c) + DEF_AWD.CountCol + 1) = False
+                            DEF_AWD.ArrMapEditSelect((DEF_AWD.OffsetCell + c) + ((b * (DEF_AWD.CountCol + 1)) - b) + 1) = False
                         End If
                     Next
                 Next
