@@ -79,7 +79,7 @@ Partial Public Class FRM_main
         DEF_AWD.T_Main(offset).BackColor = DEF_AWD.HeadersColor
         offset = offset + 1
 
-        For i = 1 To DEF_AWD.OffsetIndex_LFB
+        For i = 1 To DEF_AWD.CountCol_LFB
             If DEF_AWD.ArrMapEditSelect(offset) = True Then
                 DEF_AWD.T_Main(offset).backcolor = DEF_AWD.CellColorEdit
             Else
