@@ -499,7 +499,7 @@ Partial Public Class FRM_main
         LBL_Boot_Sim2.Text = "Sim Ret: " & tempfloatC.ToString("F0") & " "
 
         ptr = 38
-        LBL_Boot_Sim2.Text = "Layer: " & APL_COM.Monitor_28(ptr)
+        LBL_Boot_Sim2.Text = LBL_Boot_Sim2.Text & "Layer: " & APL_COM.Monitor_28(ptr)
 
     End Sub
 
