@@ -84,6 +84,7 @@ Partial Public Class FRM_main
 
         Wp2 = New System.Drawing.Point() {P1, P5, P6, P4}
         ' The red slip band is filled after the white wheel so it stays on top.
+        WD.Dispose()
         WD = New SolidBrush(System.Drawing.Color.Red)
         e.Graphics.FillPolygon(WD, Wp2)
 
@@ -93,6 +94,9 @@ Partial Public Class FRM_main
         e.Graphics.DrawLine(Pen1, X2, Y2, X3, Y3) 'Linkes oberes Rad
         e.Graphics.DrawLine(Pen1, X3, Y3, X4, Y4) 'Linkes oberes Rad
         e.Graphics.DrawLine(Pen1, X4, Y4, X1, Y1) 'Linkes oberes Rad
+        Pen1.Dispose()
+        WD.Dispose()
+        M1.Dispose()
 
 
     End Sub
@@ -167,6 +171,7 @@ Partial Public Class FRM_main
         P6 = New System.Drawing.Point(X6, Y6)
 
         Wp2 = New System.Drawing.Point() {P1, P5, P6, P4}
+        WD.Dispose()
         WD = New SolidBrush(System.Drawing.Color.Red)
         e.Graphics.FillPolygon(WD, Wp2)
 
@@ -175,6 +180,9 @@ Partial Public Class FRM_main
         e.Graphics.DrawLine(Pen1, X2, Y2, X3, Y3)
         e.Graphics.DrawLine(Pen1, X3, Y3, X4, Y4)
         e.Graphics.DrawLine(Pen1, X4, Y4, X1, Y1)
+        Pen1.Dispose()
+        WD.Dispose()
+        M1.Dispose()
 
     End Sub
 
