@@ -59,8 +59,8 @@ Partial Public Class FRM_main
                 ' index read now is kept in lastReadMap for the next close.
                 If APL_COM.FirstReadStart Then 'Read map selected from last close
                     APL_COM.FirstReadStart = False
-                    ' A stored index above the item count falls back to the first map.
-                    If lastReadMap > CMB_Awd_Tbc1_Maps_MemoryAwd_MapSelect.Items.Count Then
+                    ' A stored index at or above the item count falls back to the first map.
+                    If lastReadMap >= CMB_Awd_Tbc1_Maps_MemoryAwd_MapSelect.Items.Count Then
                         CMB_Awd_Tbc1_Maps_MemoryAwd_MapSelect.SelectedIndex = 0
                         lastReadMap = 0
                     Else
@@ -229,6 +229,7 @@ Partial Public Class FRM_main
                     LogStart = False
                     LogTime = DateTime.Now
                     MonitorPaket = 0
+                    LogWrite = 0
                     AWD_CodeMapFile()
                     LogFile_RW = SaveLoad
                     ' The array grows by ten slots, since ReDim takes the new upper bound (old
@@ -284,6 +285,7 @@ Partial Public Class FRM_main
                     LogStop = False
                     MonitorPaket = 0
                     LogFileOld = TXB_Tbc1_Appl1_LoggerFilesDir_LoggerFilesDir.Text + "\" & LoggerFileName & " - Date " & LogTime.ToString("yyyy_MM_dd") & " - Time " & LogTime.ToString("HH_mm_ss") & ".log"
+                    If Not LogStart Then IO.File.WriteAllLines(LogFileOld, LogFile_RW)
                     If System.IO.File.Exists(LogFileOld) Then
                         ' TimeSpan.Hours excludes whole days, so a recording longer than 24 hours
                         ' wraps in the name. For example, 25 h 3 min becomes 01_03_00.
