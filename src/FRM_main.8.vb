@@ -322,7 +322,8 @@ Partial Public Class FRM_main
     End Sub
     ''' <summary>
     ''' Never shows both limp mode checkboxes. With All Maps checked, the all-maps box appears only
-    ''' while clutch temperature is enabled. With All Maps unchecked, the per-map box is shown.
+    ''' while clutch temperature is enabled. With All Maps unchecked, the per-map box appears only
+    ''' while clutch temperature is enabled.
     ''' </summary>
     Public Sub LimpModeAll()
         If CBX_Tbc1_Setup1_AWD_LimpMode_AllMaps.Checked = True Then
@@ -335,7 +336,7 @@ Partial Public Class FRM_main
             End If
         Else
             CBX_Awd_Tbc1_Maps_MemoryAwd_LimpModeAll.Visible = False
-            CBX_Awd_Tbc1_Maps_MemoryAwd_LimpMode.Visible = True
+            CBX_Awd_Tbc1_Maps_MemoryAwd_LimpMode.Visible = CBX_Tbc1_Setup1_AWD_InputDataConv_Enable_ClutchTemp.Checked
         End If
     End Sub
 
