@@ -106,6 +106,28 @@ Public Class LiveTests
     End Sub
 
     <Fact>
+    Public Sub ShortRecordingIsWrittenUnderItsOwnNameWhenStopped()
+        Dim port = Connected()
+        Main.ECU_ViewConnected()
+        Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "livetests-" & Guid.NewGuid().ToString("N"))).FullName
+        Main.TXB_Tbc1_Appl1_LoggerFilesDir_LoggerFilesDir.Text = dir
+        APL_COM.MonitorEndSeqNum = 28
+        APL_COM.LogWrite = 10                       ' left from an earlier recording
+        SetupInOutTests.Raise(Main, "BTN_Main_Logger_Click")
+        For round As Byte = 1 To 3
+            EcuLinkTests.Feed(port, Mon(0, round))
+            EcuLinkTests.Feed(port, Mon(28, 0))
+            SetupInOutTests.Raise(Main, "TMR_Logger_Tick")
+        Next
+        SetupInOutTests.Raise(Main, "BTN_Main_Logger_Click")
+        SetupInOutTests.Raise(Main, "TMR_Logger_Tick")
+        Dim log = Directory.GetFiles(dir).Single()
+        Assert.Contains(" - Total Rec ", log)
+        Assert.Equal(3, File.ReadAllLines(log).SkipWhile(Function(x) x <> "Datalogger Version 1").Count() - 1)
+        Directory.Delete(dir, True)
+    End Sub
+
+    <Fact>
     Public Sub LogOfAnotherKindIsRefused()
         Connected()
         Dim file = Path.GetTempFileName()
@@ -137,6 +159,9 @@ Public Class LiveTests
         TransferTests.RunJob(port, Sub() APL_COM.SimulatorReturn = True, Function() sent().Any())
         Assert.Equal(New Byte() {&HA, 0, 2, 2, 55, 17, 3, 0, 0, &H7C, &HB0, 4, &HB0, 4, &HB0, 4, &HB0, 4, 0, 0, 0, 0, 0, 0}, sent().Last())
 
+        sim.CBX_Testing_OverLock.Checked = True
+        sim.BTN_Testing_AllOverrideCancel.PerformClick()
+        Assert.False(sim.CBX_Testing_OverLock.Checked)
         sim.Close()
         TransferTests.RunJob(port, Sub() APL_COM.SimulatorReturn = True, Function() sent().Count = 2)
         Assert.Equal(0, sent().Last()(0))
@@ -189,9 +214,19 @@ Public Class LiveTests
         Loop
         Main.TMR_SerialPort1.Enabled = True
         Assert.Equal("Uploading sucessfull 100% !", up.LB_Uploader_Status.Text)
-        Assert.Equal(255, port.Sent.Last()(1))
+        Assert.Equal(New Byte() {252, 255}, port.Sent.Last())    ' the end command alone
         Assert.Equal(rows.SelectMany(Function(r) r), data)
         up.Cancel_Button.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub DataLineWithAnOddNumberOfDigitsIsReadAsBytes()
+        Connected()
+        Dim up As APL_Uploader = Nothing
+        Assert.Empty(TransferTests.Answering(DialogResult.OK, Sub() up = OpenUploader("V:00210206", "ABC")))
+        Assert.Equal("Do you really upload the device?", up.LB_Uploader_Status.Text)
+        Assert.Equal(New Byte() {2, 2, &HA, &HBC}, {APL_COM.UploaderArrOut(0, 0), APL_COM.UploaderArrOut(0, 1), APL_COM.UploaderArrOut(0, 2), APL_COM.UploaderArrOut(0, 3)})
+        up.Close()
     End Sub
 
     <Fact>

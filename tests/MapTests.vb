@@ -92,6 +92,11 @@ Public Class MapTests
         Assert.False(Locked())
         Assert.Equal(New Byte(5) {}, DEF_AWD.AwdMap.Skip(DEF_AWD.OffArr_MPin).Take(6).ToArray())
         Assert.Equal("Serial num select : All", main.LBL_Awd_Tbc1_Maps_SerialNumSelect.Text)
+        Assert.True(main.LBL_Awd_Tbc1_Maps_Lfb_Speed.Visible And main.LBL_Awd_Tbc1_Maps_Brake_Speed.Visible)
+
+        LockClick("7", "-1")
+        Assert.True(Locked())
+        LockClick("7")
     End Sub
 
     <Fact>

@@ -216,16 +216,37 @@ Public Class SetupInOutTests
     End Sub
 
     <Fact>
-    Public Sub CanMessageInputTakesTheReceiveMessageItLists()
+    Public Sub CanMessageInputTakesTheReceiveMessageItListsAndKeepsItsBits()
         ListsFromTheProgramsTables()
         main.TXB_Tbc1_Can1_MemReceiveMess_ID_00.Text = "1A0"
         main.TXB_Tbc1_Can1_MemTransmitMess_ID_00.Text = "3B0"
         main.NUD_Main_Tbc1_Can_TransmitMess_RepeatTime_00.Value = 10
+        Dim bitBoxes As Integer
         Modal(Sub() Raise(main, "BTN_Input_Add_Click"),
               Sub(f)
                   dlg.CMB_A_SourceTarget.SelectedIndex = 1
                   Assert.StartsWith("1. CAN1,  ID (hex): 1A0", dlg.CMB_A_Can_MemMessSelect.Text)
                   Assert.Equal("1A0", dlg.TXB_A_Can_MessEditing_ID.Text)
+                  ' The dialog's simulator sends the edited message (frames 100 and 101).
+                  APL_COM.Simulator(0) = 0
+                  For i As Integer = 1 To 100
+                      If APL_COM.Simulator(0) >= 100 Then Exit For
+                      Application.DoEvents()
+                      Threading.Thread.Sleep(10)
+                  Next
+                  Assert.InRange(APL_COM.Simulator(0), 100, 101)
+                  bitBoxes = dlg.PNL_A_Can__bits.Controls.Count
+                  dlg.TRB_A_Can_MessageDataBitSetting_StartBit.Value = 50
+                  dlg.TRB_A_Can_MessageDataBitSetting_StopBit.Value = 43
+                  OkWith("Pedal")(f)
+              End Sub)
+        dlg.TRB_A_Can_MessageDataBitSetting_StartBit.Value = 1      ' as another item leaves them
+        dlg.TRB_A_Can_MessageDataBitSetting_StopBit.Value = 1
+        Pick(main.LVW_Input, 2)
+        Modal(Sub() Raise(main, "BTN_Input_Edit_Click"),
+              Sub(f)
+                  Assert.Equal({50, 43}, {dlg.TRB_A_Can_MessageDataBitSetting_StartBit.Value, dlg.TRB_A_Can_MessageDataBitSetting_StopBit.Value})
+                  Assert.Equal(bitBoxes, dlg.PNL_A_Can__bits.Controls.Count)
                   Raise(dlg, "BTN_Cancel_Click")
               End Sub)
     End Sub
