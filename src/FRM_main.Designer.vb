@@ -1038,4 +1038,5 @@ Partial Class FRM_main
     Private paintAwdTableDelay As Integer
     Private mapSelectActual As Byte
 
+    Private WithEvents CMB_Awd_Tbc1_Maps_MemoryAwd_MapSelect As System.Windows.Forms.ComboBox
 End Class

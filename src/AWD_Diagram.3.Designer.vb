@@ -1,4 +1,0 @@
-Partial Class AWD_Diagram
-    Inherits System.Windows.Forms.Form
-
-End Class

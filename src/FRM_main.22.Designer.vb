@@ -1,4 +1,0 @@
-Partial Class FRM_main
-    Inherits System.Windows.Forms.Form
-
-End Class
