@@ -54,7 +54,7 @@ Public Class APL_Uploader
     ''' 1 for U, 2 for data and 3 for the end.
     ''' </summary>
     Private Sub Decoder()
-        Dim i, j, k, l As Integer
+        Dim i, j As Integer
         Dim hex_byte(15) As Byte
         Dim temp_string As String
         Dim hex_string As String

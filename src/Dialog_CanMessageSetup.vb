@@ -11,19 +11,13 @@ Public Class Dialog_CanMessageSetup
     Private Sub Dialog_CanMessageSetup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim n As Byte
-        Dim AskedView As Byte
 
         Dim Temp_B As Byte
-        Dim Index As Integer
 
         Dim IDstring As String
 
-        Dim TextString As String
-        Dim SelectIndex As Integer
         Dim Search As Integer
-        Dim SearchLeft As Integer
         Dim SearchTop As Integer
-        Dim SearchRescal As Integer
         Dim Temp_i As Integer
         Dim Temp_j As Integer
         Dim Temp_k As Integer

@@ -29,21 +29,6 @@ Partial Public Class FRM_main
         Dim ValueInt2 As Short
         Dim ValueInt3 As Short
 
-        Dim CounterCol_main As Integer
-        Dim CounterRow_main As Integer
-        Dim CounterCol_LFB As Integer
-        Dim CounterRow_LFB As Integer
-        Dim CounterCol_BRK As Integer
-        Dim CounterRow_BRK As Integer
-        Dim CounterRow_SAH As Integer
-        Dim CounterCol_SAH As Integer
-        Dim CounterRow_SAL As Integer
-        Dim CounterCol_SAL As Integer
-        Dim CounterRow_SAF As Integer
-        Dim CounterCol_SAF As Integer
-        Dim CounterRow_SAR As Integer
-        Dim CounterCol_SAR As Integer
-
         ' Clearing first makes every byte not written below zero, including the LFB row-header
         ' gaps and the unused part of the name field.
         For i = 0 To AwdMap.Length - 1

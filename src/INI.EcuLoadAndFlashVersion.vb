@@ -269,7 +269,7 @@ Partial Module INI
         ' than New, Load, Set, Add, Copy, Edit and Remove do nothing.
         Dim Index, ReadAdr, k, k1, k2, k3, k4 As Integer
         Dim SaveEcuFlashSetting() As Byte
-        Dim MoveData, FirstTime As Boolean
+        Dim FirstTime As Boolean
         FirstTime = False
         Try
             BaseAddrOffset = 1
