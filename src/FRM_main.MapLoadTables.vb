@@ -47,7 +47,7 @@ Partial Public Class FRM_main
 
 
         Dim i As Integer
-        Dim j, k, l, m, n, o, p, q, r, s, t, u, v, w, x, y, z, z_Renamed, aa, ab, ac As Integer
+        Dim j, k, l, m, n, o, p, q, r, s, t, u, v, w, x, y, z, cellIndex, aa, ab, ac As Integer
         i = 1
 
 
@@ -64,107 +64,107 @@ Partial Public Class FRM_main
         i = OffMap_main
         ' Cells are filled row by row from OffsetIndex_main + 1, and the top-left corner is left
         ' blank.
-        z_Renamed = OffsetIndex_main + 1
-        T_Main(z_Renamed).text = " "
-        z_Renamed = z_Renamed + 1
+        cellIndex = OffsetIndex_main + 1
+        T_Main(cellIndex).text = " "
+        cellIndex = cellIndex + 1
         For j = 1 To CountCol_main - 1
 
             If CBX_Tbc1_Appl1_AWD_TablesView_ShowMilesPH.Checked = False Then
                 ' Breakpoints are 16-bit unsigned values read in machine byte order, which is
                 ' little-endian on Windows. For example, the bytes 0x50 0x00 give 80.
-                T_Main(z_Renamed).text = System.BitConverter.ToUInt16(AwdMap, i)
+                T_Main(cellIndex).text = System.BitConverter.ToUInt16(AwdMap, i)
             Else
                 ' Math.Round rounds halves to even, so 2.5 shows as 2 and 3.5 as 4.
-                T_Main(z_Renamed).text = Math.Round(System.BitConverter.ToUInt16(AwdMap, i) / MileConvert)
+                T_Main(cellIndex).text = Math.Round(System.BitConverter.ToUInt16(AwdMap, i) / MileConvert)
             End If
 
             i = i + 2
-            z_Renamed = z_Renamed + 1
+            cellIndex = cellIndex + 1
         Next j
         ' The ">" cell closes the header, so the header row is CountCol_main + 1 cells wide. Each
         ' data row read below is the same width.
-        T_Main(z_Renamed).text = ">"
-        z_Renamed = z_Renamed + 1
+        T_Main(cellIndex).text = ">"
+        cellIndex = cellIndex + 1
         For k = 1 To CountRow_main
             For l = 0 To CountCol_main
 
                 value = AwdMap(i)
                 ' Bit 7 marks a negative value, so 130 shows as -2 and 255 as -127.
                 If value > 128 Then value = (value - 128) * -1
-                T_Main((z_Renamed)).text = value
-                i = i + 1 : z_Renamed = z_Renamed + 1
+                T_Main(cellIndex).text = value
+                i = i + 1 : cellIndex = cellIndex + 1
             Next l
         Next k
 
         i = OffMap_LFB
-        z_Renamed = OffsetIndex_LFB + 1
-        T_Main(z_Renamed).text = " "
-        z_Renamed = z_Renamed + 1
+        cellIndex = OffsetIndex_LFB + 1
+        T_Main(cellIndex).text = " "
+        cellIndex = cellIndex + 1
         For m = 1 To CountCol_LFB - 1
 
             If CBX_Tbc1_Appl1_AWD_TablesView_ShowMilesPH.Checked = False Then
-                T_Main(z_Renamed).text = System.BitConverter.ToUInt16(AwdMap, i)
+                T_Main(cellIndex).text = System.BitConverter.ToUInt16(AwdMap, i)
             Else
-                T_Main(z_Renamed).text = Math.Round(System.BitConverter.ToUInt16(AwdMap, i) / MileConvert)
+                T_Main(cellIndex).text = Math.Round(System.BitConverter.ToUInt16(AwdMap, i) / MileConvert)
             End If
 
             i = i + 2
-            z_Renamed = z_Renamed + 1
+            cellIndex = cellIndex + 1
         Next m
 
-        T_Main((z_Renamed)).text = ">"
-        z_Renamed = z_Renamed + 1
-        T_Main((z_Renamed)).text = " "
-        z_Renamed = z_Renamed + 1
+        T_Main(cellIndex).text = ">"
+        cellIndex = cellIndex + 1
+        T_Main(cellIndex).text = " "
+        cellIndex = cellIndex + 1
         ' One byte after the last LFB breakpoint is skipped before the table body starts.
         i = i + 1
         For n = 1 To CountRow_LFB
             For o = 1 To CountCol_LFB
                 value = AwdMap(i)
                 If value > 128 Then value = (value - 128) * -1
-                T_Main((z_Renamed)).text = value
-                i = i + 1 : z_Renamed = z_Renamed + 1
+                T_Main(cellIndex).text = value
+                i = i + 1 : cellIndex = cellIndex + 1
             Next o
         Next n
 
         i = OffMap_BRK
-        z_Renamed = OffsetIndex_BRK + 1
-        T_Main(z_Renamed).text = " "
-        z_Renamed = z_Renamed + 1
+        cellIndex = OffsetIndex_BRK + 1
+        T_Main(cellIndex).text = " "
+        cellIndex = cellIndex + 1
         For p = 1 To CountCol_BRK - 1
 
 
             If CBX_Tbc1_Appl1_AWD_TablesView_ShowMilesPH.Checked = False Then
-                T_Main(z_Renamed).text = System.BitConverter.ToUInt16(AwdMap, i)
+                T_Main(cellIndex).text = System.BitConverter.ToUInt16(AwdMap, i)
             Else
-                T_Main(z_Renamed).text = Math.Round(System.BitConverter.ToUInt16(AwdMap, i) / MileConvert)
+                T_Main(cellIndex).text = Math.Round(System.BitConverter.ToUInt16(AwdMap, i) / MileConvert)
             End If
 
             i = i + 2
-            z_Renamed = z_Renamed + 1
+            cellIndex = cellIndex + 1
         Next p
 
-        T_Main((z_Renamed)).text = ">"
-        z_Renamed = z_Renamed + 1
+        T_Main(cellIndex).text = ">"
+        cellIndex = cellIndex + 1
 
 
         For q = 1 To CountRow_BRK
             For r = 0 To CountCol_BRK
                 value = AwdMap(i)
                 If value > 128 Then value = (value - 128) * -1
-                T_Main((z_Renamed)).text = value
-                i = i + 1 : z_Renamed = z_Renamed + 1
+                T_Main(cellIndex).text = value
+                i = i + 1 : cellIndex = cellIndex + 1
             Next r
         Next q
 
 
         i = OffMap_SAH_Normal
-        z_Renamed = OffsetIndex_SAH + 1
+        cellIndex = OffsetIndex_SAH + 1
 
         For s = 1 To CountCol_SAH
             ' Breakpoints in this table are single bytes, shown with a ">" prefix.
-            T_Main((z_Renamed)).text = ">" & AwdMap(i)
-            i = i + 1 : z_Renamed = z_Renamed + 1
+            T_Main(cellIndex).text = ">" & AwdMap(i)
+            i = i + 1 : cellIndex = cellIndex + 1
         Next s
         For t = 1 To CountRow_SAH
             If t = 2 Then
@@ -177,23 +177,23 @@ Partial Public Class FRM_main
                 If multiplier_SAH Then
                     ' As a multiplier, the raw byte is divided by 100, so 150 shows as 1.50. "F2"
                     ' formats with the current culture, so the decimal separator can be a comma.
-                    T_Main((z_Renamed)).text = (value / 100).ToString("F2")
+                    T_Main(cellIndex).text = (value / 100).ToString("F2")
                 Else
                     If value > 128 Then value = (value - 128) * -1
-                    T_Main((z_Renamed)).text = value
+                    T_Main(cellIndex).text = value
                 End If
 
-                i = i + 1 : z_Renamed = z_Renamed + 1
+                i = i + 1 : cellIndex = cellIndex + 1
             Next u
         Next t
 
 
         i = OffMap_SAL_Normal
-        z_Renamed = OffsetIndex_SAL + 1
+        cellIndex = OffsetIndex_SAL + 1
 
         For v = 1 To CountCol_SAL
-            T_Main((z_Renamed)).text = ">" & AwdMap(i)
-            i = i + 1 : z_Renamed = z_Renamed + 1
+            T_Main(cellIndex).text = ">" & AwdMap(i)
+            i = i + 1 : cellIndex = cellIndex + 1
         Next v
         For w = 1 To CountRow_SAL
             If w = 2 Then
@@ -204,53 +204,53 @@ Partial Public Class FRM_main
             For x = 1 To CountCol_SAL
                 value = AwdMap(i)
                 If multiplier_SAL Then
-                    T_Main((z_Renamed)).text = (value / 100).ToString("F2")
+                    T_Main(cellIndex).text = (value / 100).ToString("F2")
                 Else
                     If value > 128 Then value = (value - 128) * -1
-                    T_Main((z_Renamed)).text = value
+                    T_Main(cellIndex).text = value
                 End If
 
-                i = i + 1 : z_Renamed = z_Renamed + 1
+                i = i + 1 : cellIndex = cellIndex + 1
             Next x
         Next w
 
 
         i = OffMap_SAF
-        z_Renamed = OffsetIndex_SAF + 1
+        cellIndex = OffsetIndex_SAF + 1
         For y = 1 To CountCol_SAF
-            T_Main((z_Renamed)).text = ">" & AwdMap(i)
-            i = i + 1 : z_Renamed = z_Renamed + 1
+            T_Main(cellIndex).text = ">" & AwdMap(i)
+            i = i + 1 : cellIndex = cellIndex + 1
         Next y
         ' This table has a single data row, as wide as its breakpoint row.
         For z = 1 To CountCol_SAF
             value = AwdMap(i)
             If multiplier_SAF Then
-                T_Main((z_Renamed)).text = (value / 100).ToString("F2")
+                T_Main(cellIndex).text = (value / 100).ToString("F2")
             Else
                 If value > 128 Then value = (value - 128) * -1
-                T_Main((z_Renamed)).text = value
+                T_Main(cellIndex).text = value
             End If
 
-            i = i + 1 : z_Renamed = z_Renamed + 1
+            i = i + 1 : cellIndex = cellIndex + 1
         Next z
 
 
         i = OffMap_SAR
-        z_Renamed = OffsetIndex_SAR + 1
+        cellIndex = OffsetIndex_SAR + 1
         For aa = 1 To CountCol_SAR
-            T_Main((z_Renamed)).text = ">" & AwdMap(i)
-            i = i + 1 : z_Renamed = z_Renamed + 1
+            T_Main(cellIndex).text = ">" & AwdMap(i)
+            i = i + 1 : cellIndex = cellIndex + 1
         Next aa
         For ab = 1 To CountCol_SAR
             value = AwdMap(i)
             If multiplier_SAR Then
-                T_Main((z_Renamed)).text = (value / 100).ToString("F2")
+                T_Main(cellIndex).text = (value / 100).ToString("F2")
             Else
                 If value > 128 Then value = (value - 128) * -1
-                T_Main((z_Renamed)).text = value
+                T_Main(cellIndex).text = value
             End If
 
-            i = i + 1 : z_Renamed = z_Renamed + 1
+            i = i + 1 : cellIndex = cellIndex + 1
         Next ab
         Dim str As String
         str = ""
