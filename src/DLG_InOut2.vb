@@ -97,10 +97,6 @@ Public Class DLG_InOut2
         Else
             CBX_A_Can_MessageData_HighToLow.Checked = True
         End If
-        Dim aaa As Integer = 1
-        For i As Integer = 1 To CInt(NUD_A_Can_MessageData_NumberOfBits.Value)
-            aaa *= 2
-        Next
         valueChangeDisable = False
     End Sub
     'FUCTION FOR CAN DATA: sets the BITS SETING from the message data
