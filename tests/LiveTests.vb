@@ -75,14 +75,20 @@ Public Class LiveTests
         Main.CBX_Tbc1_Appl1_AWD_TablesView_ShowMilesPH.Checked = False
     End Sub
 
-    <Fact>
-    Public Sub RecordedLogPlaysBackItsPackets()
-        Dim port = Connected()
+    ''' <summary>Starts the logger's recording into a new folder, which it returns.</summary>
+    Private Shared Function StartRecording() As String
         Main.ECU_ViewConnected()
         Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "livetests-" & Guid.NewGuid().ToString("N"))).FullName
         Main.TXB_Tbc1_Appl1_LoggerFilesDir_LoggerFilesDir.Text = dir
         APL_COM.MonitorEndSeqNum = 28
         SetupInOutTests.Raise(Main, "BTN_Main_Logger_Click")
+        Return dir
+    End Function
+
+    <Fact>
+    Public Sub RecordedLogPlaysBackItsPackets()
+        Dim port = Connected()
+        Dim dir = StartRecording()
         SetupInOutTests.Raise(Main, "TMR_Logger_Tick")
         For round As Byte = 1 To 11                ' the file is written at every eleventh packet
             EcuLinkTests.Feed(port, Mon(0, round, 2 * round, 7))
@@ -108,12 +114,8 @@ Public Class LiveTests
     <Fact>
     Public Sub ShortRecordingIsWrittenUnderItsOwnNameWhenStopped()
         Dim port = Connected()
-        Main.ECU_ViewConnected()
-        Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "livetests-" & Guid.NewGuid().ToString("N"))).FullName
-        Main.TXB_Tbc1_Appl1_LoggerFilesDir_LoggerFilesDir.Text = dir
-        APL_COM.MonitorEndSeqNum = 28
         APL_COM.LogWrite = 10                       ' left from an earlier recording
-        SetupInOutTests.Raise(Main, "BTN_Main_Logger_Click")
+        Dim dir = StartRecording()
         For round As Byte = 1 To 3
             EcuLinkTests.Feed(port, Mon(0, round))
             EcuLinkTests.Feed(port, Mon(28, 0))
