@@ -339,7 +339,8 @@ Partial Public Class DLG_InputOutput
 		End If
 
 		' Checked means the start bit must be at or above the stop bit, and unchecked means at or
-		' below. For example, start 3 and stop 10 with the box checked become start 10 and stop 3.
+		' below, in bit numbers (64 minus the slider value, so the sliders run the other way). For
+		' example, start 3 and stop 10 with the box checked become start 10 and stop 3.
 		If CBX_A_Can_MessageData_HighToLow.Checked = True Then
 			If TRB_A_Can_MessageDataBitSetting_StartBit.Value > TRB_A_Can_MessageDataBitSetting_StopBit.Value Then
 				bitSwap = TRB_A_Can_MessageDataBitSetting_StartBit.Value

@@ -465,20 +465,21 @@ Partial Module INI
                     Index = StartAddr + 1
                     'Adjust Index to Begin of Selected Module
                     For k = 1 To EcuFlashSetting(StartAddr)
-                        ' FirstTime becomes True once k reaches the last module, whether the walk
-                        ' stops there or runs through.
-                        If k = EcuFlashSetting(StartAddr) Then
-                            FirstTime = True
-                        End If
                         'Start Copy at InputOutput_SelectedIndexCopy
                         If k = InputOutput_SelectedIndexCopy Then
                             Exit For
+                        End If
+                        ' FirstTime becomes True only when the walk runs through the last module,
+                        ' that is when the target is "Add New" after it.
+                        If k = EcuFlashSetting(StartAddr) Then
+                            FirstTime = True
                         End If
                         Index = Index + EcuFlashSetting(Index) + 1
                     Next k
 
                     ' Otherwise the selected module is replaced in place and the count is
-                    ' unchanged. Only the last-module branch inserts and raises the count.
+                    ' unchanged. Only "Add New" (the Last Module branch) appends and raises the
+                    ' count.
                     If FirstTime = False Then
                         'Not last Module
                         ReadAdr = Index + EcuFlashSetting(Index) + 1

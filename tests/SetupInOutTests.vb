@@ -165,6 +165,14 @@ Public Class SetupInOutTests
         Modal(Sub() Raise(main, "BTN_Input_Remove_Click"), Sub(f) CType(f, Dialog_UserYN).OK_Button.PerformClick())
         Assert.Equal({"Base In", "Horn"}, Names(main.LVW_Input))
         Assert.Equal("Pin A_42", main.LVW_Input.Items(1).SubItems(2).Text)
+        ' Copying onto the last entry replaces it, as onto any other.
+        Pick(main.LVW_Input, 1)
+        Modal(Sub() Raise(main, "BTN_Input_Copy_Click"),
+              Sub(f)
+                  dlg.CMB_A_CopyTo.SelectedIndex = 1
+                  OkWith("Base copy", 3)(f)
+              End Sub)
+        Assert.Equal({"Base In", "Base copy"}, Names(main.LVW_Input))
     End Sub
 
     <Fact>
